@@ -274,7 +274,13 @@ Module GLOBALS
 
     Public XTPLogging As Logging
 
+    ''' <summary>
+    ''' The program's start: the serial port and delay timer are set up once, then the connection
+    ''' console runs; frmMAIN is shown from it.
+    ''' </summary>
     Public Sub Main()
+        Initialise()
+        Application.Run(frmCONNECT)
     End Sub
 
     ''' <summary>

@@ -595,7 +595,7 @@ Partial Class frmMAIN
         Me.Chart.Enabled = True
         Me.Chart.Location = New System.Drawing.Point(0, 0)
         Me.Chart.Name = "Chart"
-        Me.Chart.OcxState = CType(resources.GetObject("Chart.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.Chart.OcxState = CType(resources.GetObject("Chart.OcxState"), AxiStripChartXControl.AxiStripChartX.State)
         Me.Chart.Size = New System.Drawing.Size(910, 285)
         Me.Chart.TabIndex = 228
         '

@@ -609,4 +609,124 @@ Partial Public Class frmPARAMETERS
     Private Sub comboNAMUR_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Modified(comboNAMUR)
     End Sub
+
+    ''' <summary>
+    ''' Fills the editing controls from the values last read, then joins the change handlers, so
+    ''' that filling them marks nothing as modified.
+    ''' </summary>
+    Private Sub frmPARAMETERS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' As in frmMAIN.UpdateParamsWindow, a value that a control cannot take leaves that control
+        ' as it is.
+        On Error Resume Next
+
+        With XTPVariables
+            comboGASTYPE.SelectedIndex = .MyGasType
+            comboBACKGASTYPE.SelectedIndex = .BackGasType
+            comboNAMUR.SelectedItem = .Namurlevel
+            comboTEMPUNIT.SelectedIndex = modBUSRegisters(3) And 3
+            comboALARM1.SelectedIndex = .MyStatus.Alarm1
+            comboALARM2.SelectedIndex = .MyStatus.Alarm2
+            txtLOALSP.Text = CStr(.Alarm1Sp)
+            txtHIALSP.Text = CStr(.Alarm2Sp)
+            txtCHN2OPZ.Text = CStr(.Ch2OutputZero)
+            txtCHN2OSPAN.Text = CStr(.Ch2OutputSpan)
+            txt20PCNTADJUST.Text = CStr(.Ch1Comp20pcnt)
+            txt40PCNTADJUST.Text = CStr(.Ch1Comp40pcnt)
+            txt60PCNTADJUST.Text = CStr(.Ch1Comp60pcnt)
+            txt80PCNTADJUST.Text = CStr(.Ch1Comp80pcnt)
+            txt100PCNTADJUST.Text = CStr(.Ch1Comp100pcnt)
+            comboEXTSENSORTYPE.SelectedItem = .Units.ExtSensorParameter
+            comboFIELDCAL.SelectedItem = .MySettings.FieldCalOn
+            comboEXTCOMP.SelectedItem = .MySettings.Ch1CompOn
+            adjID.Value = .Address
+            ' The date is "day/month/year" with a two-digit year, as frmMAIN builds it.
+            adjDAY.Value = CInt(.InstrumentDate.Split("/"c)(0))
+            comboMONTH.SelectedIndex = CInt(.InstrumentDate.Split("/"c)(1)) - 1
+            adjYEAR.Value = 2000 + CInt(.InstrumentDate.Split("/"c)(2))
+            adjHOURS.Value = CDate(.InstrumentTime).Hour
+            adjMINS.Value = CDate(.InstrumentTime).Minute
+        End With
+        ProcessPressure(True)
+
+        AddHandler comboGASTYPE.SelectedIndexChanged, AddressOf comboGASTYPE_SelectedIndexChanged
+        AddHandler comboBACKGASTYPE.SelectedIndexChanged, AddressOf comboBACKGASTYPE_SelectedIndexChanged
+        AddHandler comboNAMUR.SelectedIndexChanged, AddressOf comboNAMUR_SelectedIndexChanged
+        AddHandler comboALARM1.SelectedIndexChanged, AddressOf comboALARM1_SelectedIndexChanged
+        AddHandler comboALARM2.SelectedIndexChanged, AddressOf comboALARM2_SelectedIndexChanged
+        AddHandler txtLOALSP.TextChanged, AddressOf txtLOALSP_TextChanged
+        AddHandler txtHIALSP.TextChanged, AddressOf txtHIALSP_TextChanged
+        AddHandler comboEXTSENSORTYPE.SelectedIndexChanged, AddressOf comboEXTSENSORTYPE_SelectedIndexChanged
+        AddHandler comboPRESSUREUNIT.SelectedIndexChanged, AddressOf comboPRESSUREUNIT_SelectedIndexChanged
+        AddHandler txtPR_RANGE_MIN.TextChanged, AddressOf txtPR_RANGE_MIN_TextChanged
+        AddHandler txtPR_RANGE_MAX.TextChanged, AddressOf txtPR_RANGE_MAX_TextChanged
+        AddHandler comboFIELDCAL.SelectedIndexChanged, AddressOf comboFIELDCAL_SelectedIndexChanged
+        AddHandler comboEXTCOMP.SelectedIndexChanged, AddressOf comboEXTCOMP_SelectedIndexChanged
+        AddHandler adjDAY.ValueChanged, AddressOf adjDAY_ValueChanged
+        AddHandler comboMONTH.SelectedIndexChanged, AddressOf comboMONTH_SelectedIndexChanged
+        AddHandler adjYEAR.ValueChanged, AddressOf adjYEAR_ValueChanged
+        AddHandler adjHOURS.ValueChanged, AddressOf adjHOURS_ValueChanged
+        AddHandler adjMINS.ValueChanged, AddressOf adjMINS_ValueChanged
+        AddHandler adjID.ValueChanged, AddressOf adjID_ValueChanged
+        ' These have no handler of their own.
+        AddHandler txt20PCNTADJUST.TextChanged, AddressOf Control_Changed
+        AddHandler txt40PCNTADJUST.TextChanged, AddressOf Control_Changed
+        AddHandler txt60PCNTADJUST.TextChanged, AddressOf Control_Changed
+        AddHandler txt80PCNTADJUST.TextChanged, AddressOf Control_Changed
+        AddHandler txt100PCNTADJUST.TextChanged, AddressOf Control_Changed
+        AddHandler txtCHN2OPZ.TextChanged, AddressOf Control_Changed
+        AddHandler txtCHN2OSPAN.TextChanged, AddressOf Control_Changed
+        AddHandler comboTEMPUNIT.SelectedIndexChanged, AddressOf Control_Changed
+
+        AddHandler Button2.Click, AddressOf Button2_Click
+        AddHandler Button3.Click, AddressOf Button3_Click
+        AddHandler btnCALIBRATION.Click, AddressOf Button4_Click
+        AddHandler btnSETDEFAULTS.Click, AddressOf Button5_Click
+        AddHandler tmrCHECKBUSY.Tick, AddressOf tmrCHECKBUSY_Tick
+
+    End Sub
+
+    Private Sub Control_Changed(ByVal sender As Object, ByVal e As System.EventArgs)
+        Modified(CType(sender, Control))
+    End Sub
+
+    ''' <summary>
+    ''' A control in red is one that Apply still has to write.
+    ''' </summary>
+    Private Sub Modified(ByVal WhichControl As Control)
+        WhichControl.ForeColor = Color.Red
+        btnAPPLY.Enabled = True
+    End Sub
+
+    Private Function AmIRed(ByVal WhichControl As Control) As Boolean
+        Return WhichControl.ForeColor = Color.Red
+    End Function
+
+    ''' <summary>
+    ''' Shows the analyser's pressure unit and range; with FillEditors, as on Load, the editing
+    ''' controls take the same values.
+    ''' </summary>
+    Public Sub ProcessPressure(ByVal FillEditors As Boolean)
+        lblPRESSUREUNIT.Text = XTPVariables.Units.ExPressureUnit
+        lblPRRANGEMIN.Text = XTPVariables.Ch2InputZero
+        lblPRRANGEMAX.Text = XTPVariables.Ch2InputSpan
+
+        If FillEditors Then
+            comboPRESSUREUNIT.SelectedItem = XTPVariables.Units.ExPressureUnit
+            txtPR_RANGE_MIN.Text = XTPVariables.Ch2InputZero
+            txtPR_RANGE_MAX.Text = XTPVariables.Ch2InputSpan
+        End If
+    End Sub
+
+    Private Sub btnAPPLY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAPPLY.Click
+        tmrCHECKBUSY.Enabled = True
+    End Sub
+
+    Private Sub btnCLOSE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCLOSE.Click
+        Me.Hide()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Help.ShowHelp(Me, frmCONNECT.HelpProvider1.HelpNamespace, HelpNavigator.TopicId, "150")
+    End Sub
 End Class
