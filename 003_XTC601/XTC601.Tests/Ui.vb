@@ -42,7 +42,11 @@ Public Module Ui
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
+    ''' <summary>
+    ''' Sets up as GLOBALS.Main does, once, then runs a message loop.
+    ''' </summary>
     Private Sub RunLoop()
+        XTC601.GlobalModule.Initialise()
         Host = New Control()
         Host.CreateControl()
         Dim Answerer As New Timer With {.Interval = 50, .Enabled = True}

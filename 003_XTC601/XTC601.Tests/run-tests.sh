@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# The README's test command: builds, then runs every test under Mono with what the tests need:
+# an X display (an Xvfb of its own when DISPLAY is unset), the serial-line library under
+# LD_PRELOAD, socat and the analyser stand-in (the tests start their own links), the notepad
+# stand-in on PATH and MONO_IOMAP=all. Ends with the line "N passed, N failed".
+cd "$(dirname "$0")/../.."
+dotnet build -v q -nologo XTC601.slnx || exit 1
+LIBPTYIOCTL="$PWD/stubs/ptyioctl/libptyioctl.so"
+gcc -shared -fPIC -O2 -o "$LIBPTYIOCTL" stubs/ptyioctl/ptyioctl.c -ldl || exit 1
+if [ -z "${DISPLAY:-}" ]; then
+    Xvfb :98 -screen 0 1280x1024x24 -nolisten tcp &
+    XVFB_PID=$!
+    export DISPLAY=:98
+    sleep 2
+fi
+PATH="$PWD/stubs/notepad:$PATH" MONO_IOMAP=all LD_PRELOAD="$LIBPTYIOCTL" \
+    mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
+    003_XTC601/XTC601.Tests/bin/Debug/net48/XTC601.Tests.dll -noshadow -parallel none | tee /tmp/xtc601-tests.log
+RC=${PIPESTATUS[0]}
+[ -n "${XVFB_PID:-}" ] && kill $XVFB_PID
+grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" /tmp/xtc601-tests.log | tail -1 |
+    awk -F'[:,] *' '{ print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed" }'
+exit $RC
