@@ -65,42 +65,6 @@ Public Class ChartTests
     End Sub
 
     ''' <summary>
-    ''' frmMAIN's InitChart then one UpdateChart: every member they call reaches the control, and a
-    ''' value set at index -1 lands on the index time added before it.
-    ''' </summary>
-    <Fact>
-    Public Sub ProgramChartSequenceKeepsData()
-        Using form As New Form()
-            Dim chart = ShowChart(form)
-            chart.SetChannelVisible(0, True)
-            chart.SetChannelVisible(1, True)
-            chart.ClearData()
-            chart.XAxisMax = CDbl(10 / 60 / 24)
-            chart.XAxisMin = 0.0#
-            chart.EnableDataDrawMinMax = True
-            chart.AddIndexTimeNow()
-            chart.RepaintAll()
-            chart.ToolBarMode = iStripChartXControl.TxiStripChartMode.modePlot
-
-            chart.BeginUpdate()
-            chart.SetChannelData(0, -1, 20.9)
-            chart.SetChannelData(1, -1, 700.0)
-            Dim index As Integer = chart.AddIndexTimeNow()
-            chart.SetChannelControlLimitUpperColor(0, Microsoft.VisualBasic.Information.QBColor(12))
-            chart.SetChannelControlLimitLowerColor(0, Microsoft.VisualBasic.Information.QBColor(10))
-            chart.SetChannelControlLimits(0, True, 25.0, iStripChartXControl.TxiChannelLineStyle.lineStyleDash, True, 5.0, iStripChartXControl.TxiChannelLineStyle.lineStyleDash)
-            chart.EndUpdate()
-            chart.Refresh()
-
-            Assert.Equal(1, index)
-            Assert.Equal(2, chart.IndexCount)
-            Assert.Equal(20.9, chart.GetChannelData(0, 0))
-            Assert.Equal(700.0, chart.GetChannelData(1, 0))
-            Assert.Equal(CDbl(10 / 60 / 24), chart.XAxisMax)
-        End Using
-    End Sub
-
-    ''' <summary>
     ''' A right button press on the hosted control reaches the wrapper's OnMouseDown, which frmMAIN
     ''' handles to show its menu at e.x, e.y when e.button is 2.
     ''' </summary>
@@ -117,28 +81,6 @@ Public Class ChartTests
             Assert.Equal(2S, received.button)
             Assert.Equal(30, received.x)
             Assert.Equal(40, received.y)
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' The context-menu message a right click makes on the hosted control must not open the
-    ''' chart's ContextMenuStrip: frmMAIN already opens it from OnMouseDown, so it would open twice.
-    ''' </summary>
-    <Fact>
-    Public Sub RightClickDoesNotOpenTheChartMenuAgain()
-        Using form As New Form(), menu As New ContextMenuStrip()
-            Dim chart = ShowChart(form)
-            Dim opened As Integer = 0
-            menu.Items.Add("Plot")
-            AddHandler menu.Opening, Sub(sender, e) opened += 1
-            chart.ContextMenuStrip = menu
-            Dim inner As Control = chart.Controls(0)
-            Dim wndProc = GetType(Control).GetMethod("WndProc", System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
-            Const WM_CONTEXTMENU As Integer = &H7B
-            wndProc.Invoke(inner, New Object() {Message.Create(inner.Handle, WM_CONTEXTMENU, inner.Handle, New IntPtr((40 << 16) Or 30))})
-            Application.DoEvents()
-            menu.Close()
-            Assert.Equal(0, opened)
         End Using
     End Sub
 

@@ -12,10 +12,13 @@ Public Module Ui
     Public ReadOnly Titles As New List(Of String)
     ''' <summary>Texts of the message boxes answered so far, oldest first.</summary>
     Public ReadOnly Texts As New List(Of String)
+    Private Answered As Form
+    Private AnsweredAt As Date
 
     ''' <summary>
-    ''' Runs Body on the program's thread. Each message box it raises is answered with the next
-    ''' of Buttons ("Yes", "No", "OK", "Cancel"), or with its first button when none is left.
+    ''' Runs Body on the program's thread. Each modal window it raises is answered with the next
+    ''' of Buttons ("Yes", "No", "OK", "Cancel", "=text"); a message box with its first button when
+    ''' none is left.
     ''' </summary>
     Public Sub Run(ByVal Body As Action, ByVal ParamArray Buttons() As String)
         If Host Is Nothing Then
@@ -43,28 +46,48 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Sets up as GLOBALS.Main does, once, then runs a message loop.
+    ''' The thread's message loop is the program's own: GLOBALS.Main, which shows the connection
+    ''' console.
     ''' </summary>
     Private Sub RunLoop()
-        XTC601.GlobalModule.Initialise()
         Host = New Control()
         Host.CreateControl()
         Dim Answerer As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler Answerer.Tick, AddressOf Answer
         Ready.Set()
-        Application.Run()
+        XTC601.GLOBALS.Main()
     End Sub
 
+    ''' <summary>
+    ''' Answers the topmost modal window. A message box is recorded and answered with the button
+    ''' named by the next answer; another dialog takes an answer "=text" as text typed into its
+    ''' box and then its accept button, and "Cancel" as its cancel button.
+    ''' </summary>
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-        For Each F As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If F.GetType().Name <> "MessageBoxForm" OrElse Not F.Visible Then Continue For
-            Dim Wanted As String = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
+        Dim F As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Visible AndAlso x.Modal)
+        ' A window just answered may take a moment to close.
+        If F Is Nothing OrElse (F Is Answered AndAlso Now < AnsweredAt.AddMilliseconds(500)) Then Exit Sub
+        Answered = F
+        AnsweredAt = Now
+        Dim Wanted As String = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
+        If F.GetType().Name = "MessageBoxForm" Then
             Titles.Add(F.Text)
             Texts.Add(CStr(F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F)))
-            For Each B In F.Controls.OfType(Of Button)()
-                If Wanted Is Nothing OrElse B.Text = Wanted Then B.PerformClick() : Exit For
-            Next
-        Next
+            Click(F.Controls.OfType(Of Button)().FirstOrDefault(Function(x) Wanted Is Nothing OrElse x.Text = Wanted))
+        ElseIf Wanted = "Cancel" Then
+            Click(CType(F.CancelButton, Button))
+        Else
+            F.Controls.OfType(Of TextBox)().First().Text = Wanted.Substring(1)
+            Click(CType(F.AcceptButton, Button))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Clicks once this tick is over: a timer does not tick again while its handler runs, and the
+    ''' click may raise a message box of its own.
+    ''' </summary>
+    Private Sub Click(ByVal B As Button)
+        B.BeginInvoke(New MethodInvoker(AddressOf B.PerformClick))
     End Sub
 
     ''' <summary>

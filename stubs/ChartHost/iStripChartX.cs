@@ -30,6 +30,7 @@ namespace ChartHost
 			public bool Visible = true;
 			public Color Color;
 			public List<double> Data = new List<double>();
+			public double Next = double.NaN;
 			public bool UpperShow, LowerShow;
 			public double UpperValue, LowerValue;
 			public Color UpperColor = Color.Red, LowerColor = Color.Red;
@@ -62,7 +63,8 @@ namespace ChartHost
 		}
 
 		/// <summary>
-		/// Index -1 is the last index time.
+		/// Index -1 is the last index time. Data set at index -1 waits for the next index time, as
+		/// frmMAIN.UpdateChart sets the values before it adds the time they belong to.
 		/// </summary>
 		private int IndexOf(int index)
 		{
@@ -92,7 +94,11 @@ namespace ChartHost
 		int IiStripChartX.AddIndexTime(double Time)
 		{
 			this.times.Add(Time);
-			foreach (Channel channel in this.channels) channel.Data.Add(double.NaN);
+			foreach (Channel channel in this.channels)
+			{
+				channel.Data.Add(channel.Next);
+				channel.Next = double.NaN;
+			}
 			this.Changed();
 			return this.times.Count - 1;
 		}
@@ -118,7 +124,12 @@ namespace ChartHost
 		void IiStripChartX.SetChannelVisible(int Index, bool Value) { this.channels[Index].Visible = Value; this.Changed(); }
 		string IiStripChartX.GetChannelTitle(int Index) { return this.channels[Index].Title; }
 		void IiStripChartX.SetChannelTitle(int Index, string Value) { this.channels[Index].Title = Value; this.Changed(); }
-		void IiStripChartX.SetChannelData(int Channel, int Index, double Data) { this.channels[Channel].Data[this.IndexOf(Index)] = Data; this.Changed(); }
+		void IiStripChartX.SetChannelData(int Channel, int Index, double Data)
+		{
+			if (Index == -1) this.channels[Channel].Next = Data;
+			else this.channels[Channel].Data[this.IndexOf(Index)] = Data;
+			this.Changed();
+		}
 		double IiStripChartX.GetChannelData(int Channel, int Index) { return this.channels[Channel].Data[this.IndexOf(Index)]; }
 		uint IiStripChartX.GetChannelControlLimitUpperColor(int Index) { return (uint)ColorTranslator.ToOle(this.channels[Index].UpperColor); }
 		uint IiStripChartX.GetChannelControlLimitLowerColor(int Index) { return (uint)ColorTranslator.ToOle(this.channels[Index].LowerColor); }
@@ -358,9 +369,9 @@ namespace ChartHost
 		void IiStripChartX.SetChannelWarningLimitLowerValue(int Index, double Value) { throw new NotImplementedException(); }
 		void IiStripChartX.SetChannelWarningLimitLowerColor(int Index, uint Value) { throw new NotImplementedException(); }
 		bool IiStripChartX.GetChannelControlLimitUpperShow(int Index) { throw new NotImplementedException(); }
-		double IiStripChartX.GetChannelControlLimitUpperValue(int Index) { throw new NotImplementedException(); }
+		double IiStripChartX.GetChannelControlLimitUpperValue(int Index) { return this.channels[Index].UpperValue; }
 		bool IiStripChartX.GetChannelControlLimitLowerShow(int Index) { throw new NotImplementedException(); }
-		double IiStripChartX.GetChannelControlLimitLowerValue(int Index) { throw new NotImplementedException(); }
+		double IiStripChartX.GetChannelControlLimitLowerValue(int Index) { return this.channels[Index].LowerValue; }
 		bool IiStripChartX.GetChannelWarningLimitUpperShow(int Index) { throw new NotImplementedException(); }
 		double IiStripChartX.GetChannelWarningLimitUpperValue(int Index) { throw new NotImplementedException(); }
 		uint IiStripChartX.GetChannelWarningLimitUpperColor(int Index) { throw new NotImplementedException(); }
