@@ -195,8 +195,9 @@ Public Class ProgramTests
                            Assert.Equal(Color.White, Mode.Item1.ForeColor)
                            Assert.Equal(1, {.btnPLOT, .btnSCROLLX, .btnSCROLLY, .btnSIZEX, .btnSIZEY, .btnZOOM}.Count(Function(b) b.ForeColor = Color.White))
                        Next
+                       ' Plot all (Button1, which the designer keeps hidden).
                        .btnZOOM.PerformClick()
-                       .Button1.PerformClick()
+                       Raise(.Button1, "OnClick", EventArgs.Empty)
                        Assert.Equal(iStripChartXControl.TxiStripChartMode.modePlot, .Chart.ToolBarMode)
                        Assert.Equal(Color.White, .btnPLOT.ForeColor)
 
@@ -247,10 +248,11 @@ Public Class ProgramTests
 
                        ' View log starts the viewer (the notepad stand-in, xmessage) without the
                        ' program's "Logfile viewer" error.
+                       Dim Clicked As Date = Now.AddSeconds(-1)
                        .btnVIEWLOG.PerformClick()
                        Ui.Wait(1)
                        Assert.Equal({"Auto start error"}, Ui.Titles)
-                       Dim Viewers = Process.GetProcesses().Where(Function(p) p.ProcessName.EndsWith("xmessage")).ToArray()
+                       Dim Viewers = Process.GetProcesses().Where(Function(p) p.ProcessName.EndsWith("xmessage") AndAlso p.StartTime > Clicked).ToArray()
                        Assert.NotEmpty(Viewers)
                        For Each Viewer In Viewers
                            Viewer.Kill()

@@ -54,6 +54,8 @@ Public Module Ui
         Host.CreateControl()
         Dim Answerer As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler Answerer.Tick, AddressOf Answer
+        ' The runner unloads the tests' domain at the end: the program's windows close first.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Host.Invoke(New MethodInvoker(AddressOf Application.Exit))
         Ready.Set()
         XTC601.GLOBALS.Main()
     End Sub
