@@ -130,15 +130,16 @@ Public Class ProgramTests
                    Connect()
                    With Forms.frmMAIN
                        Try
-                           ' Cell temperature sensor error and external sensor input out of range.
-                           SetRegisterAndPoll(77, &H80 Or &H20)
+                           ' Cell temperature sensor error, external sensor input out of range and
+                           ' sensor error.
+                           SetRegisterAndPoll(77, &H80 Or &H20 Or &H200)
                            Ui.Wait(0.6)
                            Assert.Equal("err", .lblCELLTEMP.Text)
                            Assert.Equal("Err", .lblEXTSENVALUE.Text)
                            Assert.True(.LED_ERRORS_ON.Visible)
                            Raise(.lblERRLINK, "OnClick", EventArgs.Empty)
                            Assert.True(Forms.frmERRORS.Visible)
-                           Assert.Equal("Ext. sensor signal error" & vbCrLf & vbCrLf & "Cell temp. sensor error" & vbCrLf & vbCrLf, Forms.frmERRORS.txtERRRORS.Text)
+                           Assert.Equal("Ext. sensor signal error" & vbCrLf & vbCrLf & "Cell temp. sensor error" & vbCrLf & vbCrLf & "Sensor error" & vbCrLf & vbCrLf, Forms.frmERRORS.txtERRRORS.Text)
 
                            ' Only the compensation input out of range: the lamp flashes.
                            SetRegisterAndPoll(77, &H10)

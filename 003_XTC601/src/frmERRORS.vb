@@ -44,7 +44,7 @@ Public Class frmERRORS
         If GLOBALS.XTPVariables.MyStatus.PressureSensorError = True Then
         End If
 
-        If GLOBALS.XTPVariables.MyStatus.O2OutOfRange = True Then
+        If GLOBALS.XTPVariables.MyStatus.OxygenSensorError = True Then
 
             lcERROR = lcERROR & "Sensor error" & strCRLF
             lcCONDITION = lcCONDITION & "< 1500 Vcomp. > 3500" & strCRLF

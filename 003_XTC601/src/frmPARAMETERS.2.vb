@@ -132,6 +132,8 @@ Partial Public Class frmPARAMETERS
                 ok = WriteRegister(7, CInt(CDbl(txtHIALSP.Text) * 100) + 20000)
                 If ok Then
                     txtHIALSP.ForeColor = Color.Black
+                Else
+                    anyerror = True
                 End If
             End If
 
