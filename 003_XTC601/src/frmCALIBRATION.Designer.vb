@@ -167,7 +167,7 @@ Partial Class frmCALIBRATION
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(300, 200)
+        Me.ClientSize = New System.Drawing.Size(300, 215)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnCLOSE)
         Me.Controls.Add(Me.lblLIVEO2)

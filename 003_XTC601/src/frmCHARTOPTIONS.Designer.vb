@@ -91,7 +91,7 @@ Partial Class frmCHARTOPTIONS
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(260, 145)
+        Me.ClientSize = New System.Drawing.Size(260, 160)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnCLOSE)
         Me.Controls.Add(Me.chkCELLTEMP)

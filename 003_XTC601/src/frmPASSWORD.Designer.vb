@@ -102,7 +102,7 @@ Partial Class frmPASSWORD
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(270, 140)
+        Me.ClientSize = New System.Drawing.Size(270, 155)
         Me.ControlBox = False
         Me.Controls.Add(Me.btnCANCEL)
         Me.Controls.Add(Me.btnOK)
