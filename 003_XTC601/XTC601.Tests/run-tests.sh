@@ -11,13 +11,17 @@ if [ -z "${DISPLAY:-}" ]; then
     Xvfb :98 -screen 0 1280x1024x24 -nolisten tcp &
     XVFB_PID=$!
     export DISPLAY=:98
-    sleep 2
+    for _ in $(seq 100); do xdpyinfo >/dev/null 2>&1 && break; sleep 0.1; done
 fi
+# Output goes to a file, not a pipe: a process a failed run leaves behind would hold a pipe open.
+Log=$(mktemp)
 PATH="$PWD/stubs/notepad:$PATH" MONO_IOMAP=all LD_PRELOAD="$LIBPTYIOCTL" \
     mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
-    003_XTC601/XTC601.Tests/bin/Debug/net48/XTC601.Tests.dll -noshadow -parallel none | tee /tmp/xtc601-tests.log
-RC=${PIPESTATUS[0]}
+    003_XTC601/XTC601.Tests/bin/Debug/net48/XTC601.Tests.dll -noshadow -parallel none > "$Log" 2>&1
+RC=$?
+cat "$Log"
 [ -n "${XVFB_PID:-}" ] && kill $XVFB_PID
-grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" /tmp/xtc601-tests.log | tail -1 |
+grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$Log" | tail -1 |
     awk -F'[:,] *' '{ print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed" }'
+rm -f "$Log"
 exit $RC
