@@ -301,10 +301,11 @@ Public Class ProgramTests
                            Assert.Equal("19.5", .txtLOALARM.Text)
                            Assert.Equal("psia", .lblPRESSUREUNIT.Text)
 
-                           ' Alarm 2's set point and alarm 1's type: two writes, one to the
-                           ' register that also holds alarm 2's type, which stays.
+                           ' Alarm 2's set point, NAMUR and alarm 1's type: NAMUR and the alarm
+                           ' types share a register, and alarm 2's type and NAMUR stay.
                            Dim Alarm2Type As Integer = XTC601.ModbusModule.modBUSRegisters(27) And 12
                            .txtHIALSP.Text = "24.5"
+                           .comboNAMUR.SelectedItem = "HIGH"
                            .comboALARM1.SelectedIndex = 0
                            Assert.Equal(Color.Red, .txtHIALSP.ForeColor)
                            Assert.True(.btnAPPLY.Enabled)
@@ -316,13 +317,17 @@ Public Class ProgramTests
                            Assert.Equal("24.5", .txtHIALARM.Text)
                            Assert.Equal("OFF", .txtALARM1.Text)
                            Assert.Equal(Alarm2Type, XTC601.ModbusModule.modBUSRegisters(27) And 12)
+                           Assert.Equal("HIGH", .lblNAMUR.Text)
 
-                           ' Text that is not a number.
+                           ' Text that is not a number; polling goes on after the message.
                            .txtLOALSP.Text = "abc"
                            .btnAPPLY.PerformClick()
                            Ui.Wait(2.5)
                            Assert.Equal({"Write error"}, Ui.Titles)
                            .txtLOALSP.Text = "19.5"
+                           Dim Readings As Long = Forms.frmMAIN.NumberOfReadings
+                           Ui.Wait(2.5)
+                           Assert.True(Forms.frmMAIN.NumberOfReadings > Readings)
 
                            ' An hour edited by hand, then the PC's date and time.
                            .adjHOURS.Value = (Now.Hour + 1) Mod 24

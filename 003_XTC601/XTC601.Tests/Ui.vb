@@ -14,6 +14,8 @@ Public Module Ui
     Public ReadOnly Texts As New List(Of String)
     Private Answered As Form
     Private AnsweredAt As Date
+    ''' <summary>The modal windows answered so far, which their ShowDialog leaves undisposed.</summary>
+    Private ReadOnly Dialogs As New List(Of Form)
 
     ''' <summary>
     ''' Runs Body on the program's thread. Each modal window it raises is answered with the next
@@ -54,10 +56,25 @@ Public Module Ui
         Host.CreateControl()
         Dim Answerer As New Timer With {.Interval = 50, .Enabled = True}
         AddHandler Answerer.Tick, AddressOf Answer
-        ' The runner unloads the tests' domain at the end: the program's windows close first.
-        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Host.Invoke(New MethodInvoker(AddressOf Application.Exit))
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Host.Invoke(New MethodInvoker(AddressOf Shutdown))
         Ready.Set()
         XTC601.GLOBALS.Main()
+    End Sub
+
+    ''' <summary>
+    ''' The runner unloads the tests' domain at the end. Every window closes, and each dialog and
+    ''' form of the program is disposed here, on its own thread, so that none is left to the
+    ''' finalizer: a finalized window lays out its owner, whose font may be gone by then.
+    ''' </summary>
+    Private Sub Shutdown()
+        Application.Exit()
+        Dim Forms As XTC601.My.MyProject.MyForms = XTC601.My.MyProject.Forms
+        For Each Field In Forms.GetType().GetFields().Where(Function(x) GetType(Form).IsAssignableFrom(x.FieldType))
+            Dialogs.Add(CType(Field.GetValue(Forms), Form))
+        Next
+        For Each F In Dialogs.Where(Function(x) x IsNot Nothing AndAlso Not x.IsDisposed)
+            F.Dispose()
+        Next
     End Sub
 
     ''' <summary>
@@ -71,6 +88,7 @@ Public Module Ui
         If F Is Nothing OrElse (F Is Answered AndAlso Now < AnsweredAt.AddMilliseconds(500)) Then Exit Sub
         Answered = F
         AnsweredAt = Now
+        Dialogs.Add(F)
         Dim Wanted As String = If(Answers.Count > 0, Answers.Dequeue(), Nothing)
         If F.GetType().Name = "MessageBoxForm" Then
             Titles.Add(F.Text)

@@ -8,10 +8,13 @@ dotnet build -v q -nologo XTC601.slnx || exit 1
 LIBPTYIOCTL="$PWD/stubs/ptyioctl/libptyioctl.so"
 gcc -shared -fPIC -O2 -o "$LIBPTYIOCTL" stubs/ptyioctl/ptyioctl.c -ldl || exit 1
 if [ -z "${DISPLAY:-}" ]; then
-    Xvfb :98 -screen 0 1280x1024x24 -nolisten tcp &
+    # Xvfb picks a free display itself and writes its number once it is ready.
+    DisplayFile=$(mktemp)
+    Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$DisplayFile" &
     XVFB_PID=$!
-    export DISPLAY=:98
-    for _ in $(seq 100); do xdpyinfo >/dev/null 2>&1 && break; sleep 0.1; done
+    for _ in $(seq 100); do [ -s "$DisplayFile" ] && break; sleep 0.1; done
+    export DISPLAY=:$(head -1 "$DisplayFile")
+    rm -f "$DisplayFile"
 fi
 # Output goes to a file, not a pipe: a process a failed run leaves behind would hold a pipe open.
 Log=$(mktemp)
@@ -20,7 +23,7 @@ PATH="$PWD/stubs/notepad:$PATH" MONO_IOMAP=all LD_PRELOAD="$LIBPTYIOCTL" \
     003_XTC601/XTC601.Tests/bin/Debug/net48/XTC601.Tests.dll -noshadow -parallel none > "$Log" 2>&1
 RC=$?
 cat "$Log"
-[ -n "${XVFB_PID:-}" ] && kill $XVFB_PID
+[ -n "${XVFB_PID:-}" ] && kill $XVFB_PID && wait $XVFB_PID
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$Log" | tail -1 |
     awk -F'[:,] *' '{ print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed" }'
 rm -f "$Log"

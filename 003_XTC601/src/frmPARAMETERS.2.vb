@@ -107,6 +107,7 @@ Partial Public Class frmPARAMETERS
                         End If
                     End If
                 End If
+                newvalue = newvalue + (modBUSRegisters(27) And &HFFF0) 'Keep NAMUR and the bits above the alarms
                 ok = WriteRegister(27, newvalue)
                 If ok Then
                     comboALARM1.ForeColor = Color.Black
@@ -434,6 +435,8 @@ Partial Public Class frmPARAMETERS
 
         Catch ex As Exception
             MsgBox("An error occured when attempting to write value(s)", vbExclamation, "Write error")
+            frmMAIN.tmrGETDATA.Interval = 10
+            frmMAIN.tmrGETDATA.Enabled = True
             ' Returning False here means the caller does not show its own error box on top of this
             ' one.
             ApplyValues = False
