@@ -14,7 +14,7 @@ Public Class ProgramTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Run(Sub() Forms.frmMAIN.ConnectMe(False))
+        Ui.Run(Sub() If Forms.frmMAIN.Visible Then Forms.frmMAIN.ConnectMe(False))
     End Sub
 
     Private Shared ReadOnly Property Forms As XTC601.My.MyProject.MyForms

@@ -8,13 +8,15 @@ dotnet build -v q -nologo XTC601.slnx || exit 1
 LIBPTYIOCTL="$PWD/stubs/ptyioctl/libptyioctl.so"
 gcc -shared -fPIC -O2 -o "$LIBPTYIOCTL" stubs/ptyioctl/ptyioctl.c -ldl || exit 1
 if [ -z "${DISPLAY:-}" ]; then
-    # Xvfb picks a free display itself and writes its number once it is ready.
+    # Xvfb picks a free display itself and writes its number once it is ready; -noreset keeps it
+    # from restarting, and refusing clients meanwhile, when the check below disconnects.
     DisplayFile=$(mktemp)
-    Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$DisplayFile" &
+    Xvfb -displayfd 3 -noreset -screen 0 1280x1024x24 -nolisten tcp 3>"$DisplayFile" &
     XVFB_PID=$!
-    for _ in $(seq 100); do [ -s "$DisplayFile" ] && break; sleep 0.1; done
+    for _ in $(seq 300); do [ -s "$DisplayFile" ] && break; sleep 0.1; done
     export DISPLAY=:$(head -1 "$DisplayFile")
     rm -f "$DisplayFile"
+    xdpyinfo >/dev/null || { echo "Xvfb did not start"; kill $XVFB_PID; exit 1; }
 fi
 # Output goes to a file, not a pipe: a process a failed run leaves behind would hold a pipe open.
 Log=$(mktemp)
