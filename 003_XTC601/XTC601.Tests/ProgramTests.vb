@@ -230,6 +230,10 @@ Public Class ProgramTests
                        Dim LogFile As String = XTC601.GLOBALS.XTPLogging.LogFileName
                        Assert.Matches("\\Log files\\\d\d-\d\d-\d\d \d\d\.\d\d\.\d\d\.log$", LogFile)
 
+                       ' Choosing a file and cancelling keeps the generated name.
+                       ClickButton(Forms.frmLOGGING, "Button2")
+                       Assert.Equal(LogFile, XTC601.GLOBALS.XTPLogging.LogFileName)
+
                        ' A delayed start less than a minute ahead is refused.
                        .radioSTARTDELAY.Checked = True
                        .dtPICK_START.Value = Now.AddSeconds(30)
@@ -262,7 +266,7 @@ Public Class ProgramTests
                        .btnSTOP.PerformClick()
                        Assert.Equal("LOGGING", Forms.frmMAIN.txtLOGGING_INFO.Text)
                    End With
-               End Sub, "OK", "No")
+               End Sub, "Cancel", "OK", "No")
         Ui.Run(Sub()
                    Forms.frmLOGGING.btnSTOP.PerformClick()
                    Assert.Equal({"Logging"}, Ui.Titles)
@@ -418,6 +422,8 @@ Public Class ProgramTests
                        Assert.Equal("Off", .lblCAL02REF3.Text)
                        Assert.Equal("Field", .lblLASTCALMETHOD.Text)
                        Assert.Equal("O2 range zero", .lblGASZERO.Text)
+                       ' The bridge pot wiper value stands beside its own caption.
+                       Assert.InRange(.Label23.Top - .lblBRIDGEPOTWIPERVAL.Top, -5, 5)
 
                        Clipboard.Clear()
                        ClickButton(Forms.frmREADONLYPARAMS, "btnCOPY")

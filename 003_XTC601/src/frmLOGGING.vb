@@ -84,7 +84,7 @@ Public Class frmLOGGING
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         saveDIALOG.InitialDirectory = Application.StartupPath & "\Log files\"
-        saveDIALOG.ShowDialog()
+        If saveDIALOG.ShowDialog() <> DialogResult.OK Then Exit Sub
         XTPLogging.LogFileName = saveDIALOG.FileName
         ' A name of five characters or fewer counts as no choice, so the text box and START stay
         ' as they were.
@@ -117,9 +117,9 @@ Public Class frmLOGGING
             dtPICK_START.Enabled = False
         Else
             dtPICK_START.Enabled = True
-            ' The picker is preset to the earliest start the START check accepts at this moment.
-            ' If the user waits before clicking START, this preset fails that check.
-            dtPICK_START.Value = DateTime.Now.AddMinutes(1)
+            ' The picker is preset a minute beyond the earliest start the START check accepts, so
+            ' the preset still passes that check when START is clicked within the minute.
+            dtPICK_START.Value = DateTime.Now.AddMinutes(2)
         End If
 
     End Sub
@@ -451,9 +451,12 @@ Public Class frmLOGGING
         Catch ex As Exception
             Dim q As MsgBoxResult = MsgBox("There was a problem opening Windows notepad." & vbCr & "Do you want to open a Windows explorer window and browse the logfiles instead?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Logfile viewer")
             If q = MsgBoxResult.Yes Then
-                ' Reached only if notepad could not be started. Explorer is given the same file
-                ' path.
-                System.Diagnostics.Process.Start("explorer.exe", XTPLogging.LogFileName)
+                ' Reached only if notepad could not be started. Explorer is given the log folder.
+                Try
+                    System.Diagnostics.Process.Start("explorer.exe", Application.StartupPath & "\Log files\")
+                Catch exExplorer As Exception
+                    MsgBox("There was a problem opening Windows explorer.", MsgBoxStyle.Critical, "Logfile viewer")
+                End Try
             End If
         End Try
 

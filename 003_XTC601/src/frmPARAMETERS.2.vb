@@ -393,6 +393,8 @@ Partial Public Class frmPARAMETERS
             If ok Then
                 comboFIELDCAL.ForeColor = Color.Black
                 comboEXTCOMP.ForeColor = Color.Black
+            Else
+                anyerror = True
             End If
 
             '-----------------------------------------------------------------------------------------------------------------------------------

@@ -882,7 +882,7 @@ Partial Class frmPARAMETERS
         Me.adjHOURS.BackColor = System.Drawing.Color.WhiteSmoke
         Me.adjHOURS.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.adjHOURS.Location = New System.Drawing.Point(615, 160)
-        Me.adjHOURS.Maximum = New Decimal(New Integer() {24, 0, 0, 0})
+        Me.adjHOURS.Maximum = New Decimal(New Integer() {23, 0, 0, 0})
         Me.adjHOURS.Name = "adjHOURS"
         Me.adjHOURS.Size = New System.Drawing.Size(111, 17)
         Me.adjHOURS.TabIndex = 390

@@ -278,7 +278,7 @@ Partial Class frmREADONLYPARAMS
         Me.Label22.AutoSize = True
         Me.Label22.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label22.ForeColor = System.Drawing.Color.Gray
-        Me.Label22.Location = New System.Drawing.Point(17, 253)
+        Me.Label22.Location = New System.Drawing.Point(17, 272)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(118, 18)
         Me.Label22.TabIndex = 265
@@ -290,7 +290,7 @@ Partial Class frmREADONLYPARAMS
         Me.Label23.AutoSize = True
         Me.Label23.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label23.ForeColor = System.Drawing.Color.Gray
-        Me.Label23.Location = New System.Drawing.Point(17, 272)
+        Me.Label23.Location = New System.Drawing.Point(17, 253)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(129, 18)
         Me.Label23.TabIndex = 264
