@@ -567,7 +567,7 @@ Partial Public Class frmPARAMETERS
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCALIBRATION_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The calibration button is passed to the password form rather than opened directly.
         frmPASSWORD.ShowMe(btnCALIBRATION)
     End Sub
@@ -589,7 +589,7 @@ Partial Public Class frmPARAMETERS
     End Sub
 
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSETDEFAULTS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The defaults button is passed to the password form in the same way.
         frmPASSWORD.ShowMe(btnSETDEFAULTS)
     End Sub
@@ -694,8 +694,8 @@ Partial Public Class frmPARAMETERS
 
         AddHandler Button2.Click, AddressOf Button2_Click
         AddHandler Button3.Click, AddressOf Button3_Click
-        AddHandler btnCALIBRATION.Click, AddressOf Button4_Click
-        AddHandler btnSETDEFAULTS.Click, AddressOf Button5_Click
+        AddHandler btnCALIBRATION.Click, AddressOf btnCALIBRATION_Click
+        AddHandler btnSETDEFAULTS.Click, AddressOf btnSETDEFAULTS_Click
         AddHandler tmrCHECKBUSY.Tick, AddressOf tmrCHECKBUSY_Tick
 
     End Sub
