@@ -461,9 +461,9 @@ Module GLOBALS
             ' Alarm 2 is written before Alarm 1. In the date format, "/" becomes the current
             ' culture's date separator, so the date text can differ between machines.
             AppString = Now.Date.ToString("dd/MM/yy") & _
-                        TabSep & CStr(TimeString) & _
+                        TabSep & TimeString & _
                         TabSep & CStr(XTPVariables.O2pcnt_NO_Hsr) & _
-                        TabSep & CStr(XTPVariables.GasTypeAsString) & _
+                        TabSep & XTPVariables.GasTypeAsString & _
                         TabSep & CStr(XTPVariables.CellTemp) & _
                         TabSep & Alarm2String & _
                         TabSep & Alarm1String & _
@@ -472,11 +472,11 @@ Module GLOBALS
                         TabSep & CStr(bTempStable) & _
                         TabSep & CStr(XTPVariables.MyStatus.CellTempSensorError) & _
                         TabSep & CStr(XTPVariables.MyStatus.OxygenSensorError) & _
-                        TabSep & CStr(XTPVariables.MySettings.FieldCalOn) & _
+                        TabSep & XTPVariables.MySettings.FieldCalOn & _
                         TabSep & XTPVariables.MySettings.Ch1CompOn & _
-                        TabSep & CStr(XTPVariables.MySettings.InterferenceGasCompOn) & _
-                        TabSep & CStr(InputmA2) & _
-                        TabSep & CStr(Comments)
+                        TabSep & XTPVariables.MySettings.InterferenceGasCompOn & _
+                        TabSep & InputmA2 & _
+                        TabSep & Comments
             LogFile.WriteLine(AppString)
             ' The file is opened and closed on every call, so it is not held open between
             ' readings.

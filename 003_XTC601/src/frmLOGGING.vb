@@ -206,7 +206,6 @@ Public Class frmLOGGING
             ' Stored again here because the combo's change event may not have fired since the
             ' window was last used.
             XTPLogging.LoggingInterval = GetLogInterval()
-            Dim log_string As String = ""
 
             If radioSTOPDELAY.Checked Then
                 'a stop time/date has been set

@@ -136,7 +136,7 @@ Public Class frmMAIN
         End If
 
         'this should be plot all
-        Chart.XAxisMax = CDbl(10 / 60 / 24)
+        Chart.XAxisMax = 10 / 60 / 24
         Chart.XAxisMin = 0.0#
         Chart.EnableDataDrawMinMax = True
         Chart.AddIndexTimeNow()
@@ -171,9 +171,6 @@ Public Class frmMAIN
 
         '--- if we don't pass a specific path, assume current project folder
         Dim TimeNow As String
-
-        Dim MyDate As DateTime = Nothing
-        MyDate = Today
 
         If LogPath Is Nothing Then LogPath = My.Application.Info.DirectoryPath & "\Log files\"
 
@@ -391,11 +388,11 @@ Public Class frmMAIN
             .lblMAOP120MA.Text = CStr(XTPVariables.mAOutput1_20mACalPoint)
             .lblMAOP24MA.Text = CStr(XTPVariables.mAOutput2_4mACalPoint)
             .lblMAOP220MA.Text = CStr(XTPVariables.mAOutput2_20mACalPoint)
-            .lblLASTCALDATE.Text = CStr(XTPVariables.LastCalDate)
+            .lblLASTCALDATE.Text = XTPVariables.LastCalDate
             .lblTEMPOS.Text = CStr(XTPVariables.PCBTempOffset)
             .lblHRSOFOP.Text = CStr(XTPVariables.HoursOfOperation)
             .lblVCOMP.Text = CStr(XTPVariables.Vcomp)
-            .lblFIRMWARE.Text = CStr(XTPVariables.Firmware)
+            .lblFIRMWARE.Text = XTPVariables.Firmware
 
             .lblLIVEADC2.Text = CStr(XTPVariables.LiveADC2_O2)
             .lblLIVEADCMAIP1.Text = CStr(XTPVariables.LiveADC_mAInput1)
@@ -450,19 +447,19 @@ Public Class frmMAIN
             .lblWHOLEDATE.Text = XTPVariables.InstrumentDate
             .lblWHOLETIME.Text = XTPVariables.InstrumentTime
 
-            .lblDAY.Text = CStr(XTPVariables.InstrumentDate.Split("/"c).ElementAt(0))
+            .lblDAY.Text = XTPVariables.InstrumentDate.Split("/"c).ElementAt(0)
             MonthValue = CInt(XTPVariables.InstrumentDate.Split("/"c).ElementAt(1))
 
             ' MonthValue runs from 1 to 12, while ShortMonths is indexed from 0 to 11.
             .lblMONTH.Text = CStr(ShortMonths(MonthValue - 1))
-            .lblYEAR.Text = CStr(XTPVariables.InstrumentDate.Split("/"c).ElementAt(2))
+            .lblYEAR.Text = XTPVariables.InstrumentDate.Split("/"c).ElementAt(2)
             ' CDate parses the "HH:mm:ss" text built by GetInstrumentTime.
             .lblHOUR.Text = CStr(CDate(XTPVariables.InstrumentTime).Hour)
             .lblMINS.Text = CStr(CDate(XTPVariables.InstrumentTime).Minute)
 
             .lblID.Text = CStr(XTPVariables.Address)
-            .lblFIELDCAL.Text = CStr(XTPVariables.MySettings.FieldCalOn)
-            .lblEXTCOMP.Text = CStr(XTPVariables.MySettings.Ch1CompOn)
+            .lblFIELDCAL.Text = XTPVariables.MySettings.FieldCalOn
+            .lblEXTCOMP.Text = XTPVariables.MySettings.Ch1CompOn
             .lblGASNOW.Text = XTPVariables.GasTypeAsString
             .lblBACKGAS.Text = XTPVariables.BackGasAsString
 
@@ -1065,7 +1062,7 @@ Err_GetLastCalDate:
         If XTPVariables.MyStatus.CellTempSensorError = True Then
             lblCELLTEMP.Text = "err"
         Else
-            lblCELLTEMP.Text = FormatNumber(CSng(XTPVariables.CellTemp), 1, TriState.True, TriState.False, TriState.UseDefault)
+            lblCELLTEMP.Text = FormatNumber(XTPVariables.CellTemp, 1, TriState.True, TriState.False, TriState.UseDefault)
         End If
 
         If InStr(XTPVariables.Units.TempUnit, "K") <> 0 Then
@@ -1169,11 +1166,11 @@ Err_GetLastCalDate:
 
         ' Shows a leading zero, a minus sign instead of parentheses for negatives, and default
         ' digit grouping.
-        lblOXYGEN.Text = FormatNumber(CSng(XTPVariables.O2pcnt_NO_Hsr), NumDPs, TriState.True, TriState.False, TriState.UseDefault)
+        lblOXYGEN.Text = FormatNumber(XTPVariables.O2pcnt_NO_Hsr, NumDPs, TriState.True, TriState.False, TriState.UseDefault)
 
         ProcessCellTemp()
 
-        lblPCBTEMP.Text = FormatNumber(CSng(XTPVariables.PCBTemp), 0, TriState.True, TriState.False, TriState.UseDefault)
+        lblPCBTEMP.Text = FormatNumber(XTPVariables.PCBTemp, 0, TriState.True, TriState.False, TriState.UseDefault)
 
         If InStr(XTPVariables.Units.TempUnit, "K") <> 0 Then
             lblPCB_T_UNITS.Text = "K"
@@ -1215,7 +1212,7 @@ Err_GetLastCalDate:
 
         'get the 8 digit HexValue from the high and low regs
 
-        HexValue = CLng((HighReg * 65536) + LowReg).ToString("x8")
+        HexValue = ((HighReg * 65536) + LowReg).ToString("x8")
 
         SingleVal = ConvertHexToSingle(HexValue)
 
@@ -1520,7 +1517,7 @@ Err_GetLastCalDate:
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         'this is plot all
-        Chart.XAxisMax = CDbl(10 / 60 / 24)
+        Chart.XAxisMax = 10 / 60 / 24
         Chart.XAxisMin = 0.0#
         Chart.EnableDataDrawMinMax = True
         Chart.AddIndexTimeNow()
