@@ -901,17 +901,17 @@ Err_GetLastCalDate:
         'Docking register section in the LiveViewData section
         '--------------------------------------------------
         '#1
-        XTPVariables.Address = CByte(modBUSRegisters(0))
+        XTPVariables.Address = CByte(modBUSRegisters(RegisterMap.ADDRESS))
         ' Settings, units and the gas types are decoded first, because the display code compares
         ' against the strings they produce.
-        GetSettings(modBUSRegisters(1))
+        GetSettings(modBUSRegisters(RegisterMap.SETTINGS))
 
-        XTPVariables.Contrast = RegC(modBUSRegisters(2), "low")
-        XTPVariables.Brightness = RegC(modBUSRegisters(2), "high")
+        XTPVariables.Contrast = RegC(modBUSRegisters(RegisterMap.DISPLAY), "low")
+        XTPVariables.Brightness = RegC(modBUSRegisters(RegisterMap.DISPLAY), "high")
 
-        GetUnits(modBUSRegisters(3))
+        GetUnits(modBUSRegisters(RegisterMap.UNITS))
 
-        XTPVariables.ChartInterval = CByte(modBUSRegisters(4))
+        XTPVariables.ChartInterval = CByte(modBUSRegisters(RegisterMap.CHART_INTERVAL))
 
         ' GasType.XXXX is shown as an empty string. Any other value uses its enum name.
         XTPVariables.BackGasType = CType(modBUSRegisters(5), GasType)
@@ -924,29 +924,29 @@ Err_GetLastCalDate:
 
         'start of alarms
 
-        XTPVariables.Alarm1Sp = RegG(modBUSRegisters(6))
+        XTPVariables.Alarm1Sp = RegG(modBUSRegisters(RegisterMap.ALARM_1))
         ' Setpoints, ranges and compensation points all use the RegG scaling: subtract 20000,
         ' divide by 100.
-        XTPVariables.Alarm2Sp = RegG(modBUSRegisters(7))
+        XTPVariables.Alarm2Sp = RegG(modBUSRegisters(RegisterMap.ALARM_2))
 
-        XTPVariables.O2RangeZero = RegG(modBUSRegisters(8))
-        XTPVariables.O2RangeSpan = RegG(modBUSRegisters(9))
+        XTPVariables.O2RangeZero = RegG(modBUSRegisters(RegisterMap.O2RANGE_ZERO))
+        XTPVariables.O2RangeSpan = RegG(modBUSRegisters(RegisterMap.O2RANGE_SPAN))
 
-        XTPVariables.Ch1Comp20pcnt = RegG(modBUSRegisters(10))
-        XTPVariables.Ch1Comp40pcnt = RegG(modBUSRegisters(11))
-        XTPVariables.Ch1Comp60pcnt = RegG(modBUSRegisters(12))
-        XTPVariables.Ch1Comp80pcnt = RegG(modBUSRegisters(13))
-        XTPVariables.Ch1Comp100pcnt = RegG(modBUSRegisters(14))
+        XTPVariables.Ch1Comp20pcnt = RegG(modBUSRegisters(RegisterMap.CH1COMP_20pcnt))
+        XTPVariables.Ch1Comp40pcnt = RegG(modBUSRegisters(RegisterMap.CH1COMP_40pcnt))
+        XTPVariables.Ch1Comp60pcnt = RegG(modBUSRegisters(RegisterMap.CH1COMP_60pcnt))
+        XTPVariables.Ch1Comp80pcnt = RegG(modBUSRegisters(RegisterMap.CH1COMP_80pcnt))
+        XTPVariables.Ch1Comp100pcnt = RegG(modBUSRegisters(RegisterMap.CH1COMP_100pcnt))
 
-        XTPVariables.N2VcompADC = modBUSRegisters(15)
-        XTPVariables.BackGVcompADC = modBUSRegisters(16)
+        XTPVariables.N2VcompADC = modBUSRegisters(RegisterMap.N2VCOMPADC)
+        XTPVariables.BackGVcompADC = modBUSRegisters(RegisterMap.BACKG_VCOMP_ADC)
 
-        XTPVariables.BackGZero = RegG(modBUSRegisters(17))
-        XTPVariables.BackGSpan = RegG(modBUSRegisters(18))
-        XTPVariables.BackGCalVal = RegG(modBUSRegisters(19))
+        XTPVariables.BackGZero = RegG(modBUSRegisters(RegisterMap.BACKG_ZERO))
+        XTPVariables.BackGSpan = RegG(modBUSRegisters(RegisterMap.BACKG_SPAN))
+        XTPVariables.BackGCalVal = RegG(modBUSRegisters(RegisterMap.BACKG_CAL_VAL))
 
-        XTPVariables.Ch2InputZero = RegF(modBUSRegisters(20))
-        XTPVariables.Ch2InputSpan = RegF(modBUSRegisters(21))
+        XTPVariables.Ch2InputZero = RegF(modBUSRegisters(RegisterMap.CH2_INP_ZERO))
+        XTPVariables.Ch2InputSpan = RegF(modBUSRegisters(RegisterMap.CH2_INP_SPAN))
 
         XTPVariables.MyGasType = CType(modBUSRegisters(22), GasType)
 
@@ -956,10 +956,10 @@ Err_GetLastCalDate:
             XTPVariables.GasTypeAsString = GetGasType(XTPVariables.MyGasType)
         End If
 
-        XTPVariables.CelTempSP = CByte(modBUSRegisters(23))
-        XTPVariables.PIDProp = modBUSRegisters(24)
-        XTPVariables.PIDInt = modBUSRegisters(25)
-        XTPVariables.PIDDer = modBUSRegisters(26)
+        XTPVariables.CelTempSP = CByte(modBUSRegisters(RegisterMap.CELL_TEMP_SP))
+        XTPVariables.PIDProp = modBUSRegisters(RegisterMap.PID_PROP)
+        XTPVariables.PIDInt = modBUSRegisters(RegisterMap.PID_INT)
+        XTPVariables.PIDDer = modBUSRegisters(RegisterMap.PID_DER)
 
         'v1.0.0.2 change
         If (modBUSRegisters(27) And &H10) = &H10 Then

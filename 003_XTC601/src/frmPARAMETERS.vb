@@ -76,16 +76,16 @@ Partial Public Class frmPARAMETERS
 
             If AmIRed(comboTEMPUNIT) Then
                 'First - get the current value
-                newvalue = modBUSRegisters(3) And &HFFFC
+                newvalue = modBUSRegisters(RegisterMap.UNITS) And &HFFFC
                 ' Temperature unit is bits 0-1 of register 3. "F" is tested before "C"; an item
                 ' containing neither is sent as 2.
                 If InStr(comboTEMPUNIT.SelectedItem, "F") Then
-                    ok = WriteRegister(3, newvalue Or 1)
+                    ok = WriteRegister(RegisterMap.UNITS, newvalue Or 1)
                 Else
                     If InStr(comboTEMPUNIT.SelectedItem, "C") Then
-                        ok = WriteRegister(3, newvalue)
+                        ok = WriteRegister(RegisterMap.UNITS, newvalue)
                     Else
-                        ok = WriteRegister(3, newvalue Or 2)
+                        ok = WriteRegister(RegisterMap.UNITS, newvalue Or 2)
                     End If
                 End If
                 If ok Then
@@ -128,7 +128,7 @@ Partial Public Class frmPARAMETERS
                 ' Set points are sent as value x 100 plus an offset of 20000, so negatives stay
                 ' positive on the wire. For example, 12.34 goes as 21234 and -1.5 as 19850. Text
                 ' that is not a number throws and ends in the catch block.
-                ok = WriteRegister(6, CInt(CDbl(txtLOALSP.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.ALARM_1, CInt(CDbl(txtLOALSP.Text) * 100) + 20000)
                 If ok Then
                     txtLOALSP.ForeColor = Color.Black
                 Else
@@ -137,7 +137,7 @@ Partial Public Class frmPARAMETERS
             End If
 
             If AmIRed(txtHIALSP) Then
-                ok = WriteRegister(7, CInt(CDbl(txtHIALSP.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.ALARM_2, CInt(CDbl(txtHIALSP.Text) * 100) + 20000)
                 If ok Then
                     txtHIALSP.ForeColor = Color.Black
                 Else
@@ -171,7 +171,7 @@ Partial Public Class frmPARAMETERS
 
             If AmIRed(txt20PCNTADJUST) Then
                 ' Calibration adjustments use the same x 100 + 20000 encoding; 0 is sent as 20000.
-                ok = WriteRegister(10, CInt(CDbl(txt20PCNTADJUST.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.CH1COMP_20pcnt, CInt(CDbl(txt20PCNTADJUST.Text) * 100) + 20000)
                 If ok Then
                     txt20PCNTADJUST.ForeColor = Color.Black
                 Else
@@ -180,7 +180,7 @@ Partial Public Class frmPARAMETERS
             End If
 
             If AmIRed(txt40PCNTADJUST) Then
-                ok = WriteRegister(11, CInt(CDbl(txt40PCNTADJUST.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.CH1COMP_40pcnt, CInt(CDbl(txt40PCNTADJUST.Text) * 100) + 20000)
                 If ok Then
                     txt40PCNTADJUST.ForeColor = Color.Black
                 Else
@@ -189,7 +189,7 @@ Partial Public Class frmPARAMETERS
             End If
 
             If AmIRed(txt60PCNTADJUST) Then
-                ok = WriteRegister(12, CInt(CDbl(txt60PCNTADJUST.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.CH1COMP_60pcnt, CInt(CDbl(txt60PCNTADJUST.Text) * 100) + 20000)
                 If ok Then
                     txt60PCNTADJUST.ForeColor = Color.Black
                 Else
@@ -198,7 +198,7 @@ Partial Public Class frmPARAMETERS
             End If
 
             If AmIRed(txt80PCNTADJUST) Then
-                ok = WriteRegister(13, CInt(CDbl(txt80PCNTADJUST.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.CH1COMP_80pcnt, CInt(CDbl(txt80PCNTADJUST.Text) * 100) + 20000)
                 If ok Then
                     txt80PCNTADJUST.ForeColor = Color.Black
                 Else
@@ -207,7 +207,7 @@ Partial Public Class frmPARAMETERS
             End If
 
             If AmIRed(txt100PCNTADJUST) Then
-                ok = WriteRegister(14, CInt(CDbl(txt100PCNTADJUST.Text) * 100) + 20000)
+                ok = WriteRegister(RegisterMap.CH1COMP_100pcnt, CInt(CDbl(txt100PCNTADJUST.Text) * 100) + 20000)
                 If ok Then
                     txt100PCNTADJUST.ForeColor = Color.Black
                 Else
@@ -220,24 +220,24 @@ Partial Public Class frmPARAMETERS
             'This one is a bit of a faff
             If AmIRed(comboEXTSENSORTYPE) Then
                 'First - get the current value
-                newvalue = modBUSRegisters(3) And &HC7FF
+                newvalue = modBUSRegisters(RegisterMap.UNITS) And &HC7FF
                 ' External sensor type is bits 11-13 of register 3, cleared by &HC7FF: None 0, Dew
                 ' point 2048, Temperature 4096, Pressure 6144, Other 8192. These are exact string
                 ' matches, so renaming a list item stops its write.
                 If comboEXTSENSORTYPE.SelectedItem = "None" Then
-                    ok = WriteRegister(3, newvalue)
+                    ok = WriteRegister(RegisterMap.UNITS, newvalue)
                 Else
                     If comboEXTSENSORTYPE.SelectedItem = "Dew point" Then
-                        ok = WriteRegister(3, newvalue Or 2048)
+                        ok = WriteRegister(RegisterMap.UNITS, newvalue Or 2048)
                     Else
                         If comboEXTSENSORTYPE.SelectedItem = "Temperature" Then
-                            ok = WriteRegister(3, newvalue Or 4096)
+                            ok = WriteRegister(RegisterMap.UNITS, newvalue Or 4096)
                         Else
                             If comboEXTSENSORTYPE.SelectedItem = "Pressure" Then
-                                ok = WriteRegister(3, newvalue Or 6144)
+                                ok = WriteRegister(RegisterMap.UNITS, newvalue Or 6144)
                             Else
                                 If comboEXTSENSORTYPE.SelectedItem = "Other" Then
-                                    ok = WriteRegister(3, newvalue Or 8192)
+                                    ok = WriteRegister(RegisterMap.UNITS, newvalue Or 8192)
                                 End If
                             End If
                         End If
@@ -253,17 +253,17 @@ Partial Public Class frmPARAMETERS
             '-----------------------------------------------------------------------------------------------------------------------------------
             If AmIRed(comboPRESSUREUNIT) Then
                 'First - get the current value
-                newvalue = modBUSRegisters(3) And &HFFF3
+                newvalue = modBUSRegisters(RegisterMap.UNITS) And &HFFF3
                 ' Pressure unit is bits 2-3 of register 3, cleared by &HFFF3: psia 0, bara 4, kPa
                 ' 8. These are exact string matches.
                 If comboPRESSUREUNIT.SelectedItem = "psia" Then
-                    ok = WriteRegister(3, newvalue)
+                    ok = WriteRegister(RegisterMap.UNITS, newvalue)
                 Else
                     If comboPRESSUREUNIT.SelectedItem = "bara" Then
-                        ok = WriteRegister(3, newvalue Or 4)
+                        ok = WriteRegister(RegisterMap.UNITS, newvalue Or 4)
                     Else
                         If comboPRESSUREUNIT.SelectedItem = "kPa" Then
-                            ok = WriteRegister(3, newvalue Or 8)
+                            ok = WriteRegister(RegisterMap.UNITS, newvalue Or 8)
                         End If
                     End If
                 End If
@@ -278,7 +278,7 @@ Partial Public Class frmPARAMETERS
             If AmIRed(txtPR_RANGE_MIN) Then
                 ' Pressure range uses x 10 rather than x 100, so one decimal place survives. For
                 ' example, 3.5 goes as 20035.
-                ok = WriteRegister(20, CInt(CDbl(txtPR_RANGE_MIN.Text) * 10) + 20000)
+                ok = WriteRegister(RegisterMap.CH2_INP_ZERO, CInt(CDbl(txtPR_RANGE_MIN.Text) * 10) + 20000)
                 If ok Then
                     txtPR_RANGE_MIN.ForeColor = Color.Black
                 Else
@@ -286,7 +286,7 @@ Partial Public Class frmPARAMETERS
                 End If
             End If
             If AmIRed(txtPR_RANGE_MAX) Then
-                ok = WriteRegister(21, CInt(CDbl(txtPR_RANGE_MAX.Text) * 10) + 20000)
+                ok = WriteRegister(RegisterMap.CH2_INP_SPAN, CInt(CDbl(txtPR_RANGE_MAX.Text) * 10) + 20000)
                 If ok Then
                     txtPR_RANGE_MAX.ForeColor = Color.Black
                 Else
@@ -364,7 +364,7 @@ Partial Public Class frmPARAMETERS
                     frmMAIN.tmrGETDATA.Enabled = False
                     picSPINNER.Visible = True
                     lblAPPLYCHANGES.Visible = True
-                    ok = WriteRegister(0, adjID.Value)
+                    ok = WriteRegister(RegisterMap.ADDRESS, adjID.Value)
                     If ok Then
                         picSPINNER.Visible = False
                         lblAPPLYCHANGES.Visible = False
@@ -395,8 +395,8 @@ Partial Public Class frmPARAMETERS
             If comboFIELDCAL.SelectedItem = "On" Then Aux = 1
             If comboEXTCOMP.SelectedItem = "On" Then Aux = Aux + 4
             'IMPORTANT - clear bits 0/1/2/4, leave the other ones as they are
-            newreg = modBUSRegisters(1) And &HFFE8
-            ok = WriteRegister(1, Aux Or newreg)
+            newreg = modBUSRegisters(RegisterMap.SETTINGS) And &HFFE8
+            ok = WriteRegister(RegisterMap.SETTINGS, Aux Or newreg)
             If ok Then
                 comboFIELDCAL.ForeColor = Color.Black
                 comboEXTCOMP.ForeColor = Color.Black
@@ -638,7 +638,7 @@ Partial Public Class frmPARAMETERS
             comboGASTYPE.SelectedIndex = .MyGasType
             comboBACKGASTYPE.SelectedIndex = .BackGasType
             comboNAMUR.SelectedItem = .Namurlevel
-            comboTEMPUNIT.SelectedIndex = modBUSRegisters(3) And 3
+            comboTEMPUNIT.SelectedIndex = modBUSRegisters(RegisterMap.UNITS) And 3
             comboALARM1.SelectedIndex = .MyStatus.Alarm1
             comboALARM2.SelectedIndex = .MyStatus.Alarm2
             txtLOALSP.Text = CStr(.Alarm1Sp)
