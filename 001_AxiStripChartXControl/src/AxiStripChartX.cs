@@ -146,9 +146,9 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AxisGridColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				// GetOleColorFromColor gives the OLE form of the colour. The cast to uint matches
-				// the control's property type.
-				this.ocx.AxisGridColor = ((uint)(GetOleColorFromColor(value)));
+				// GetOleColorFromColor gives the OLE form of the colour, a uint as the control's
+				// property type is.
+				this.ocx.AxisGridColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -403,7 +403,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("XAxisTickMajorColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.XAxisTickMajorColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.XAxisTickMajorColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -452,7 +452,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("XAxisTickMinorColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.XAxisTickMinorColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.XAxisTickMinorColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -650,7 +650,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("YAxisTickMajorColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.YAxisTickMajorColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.YAxisTickMajorColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -699,7 +699,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("YAxisTickMinorColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.YAxisTickMinorColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.YAxisTickMinorColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1047,7 +1047,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CursorColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.CursorColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.CursorColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1064,7 +1064,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CursorChannelBackgroundColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.CursorChannelBackgroundColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.CursorChannelBackgroundColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1081,7 +1081,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("CursorChannelFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.CursorChannelFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.CursorChannelFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1114,7 +1114,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("BackGroundColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.BackGroundColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.BackGroundColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1135,7 +1135,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("TitleFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.TitleFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.TitleFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1152,7 +1152,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("XAxisTitleFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.XAxisTitleFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.XAxisTitleFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1169,7 +1169,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("YAxisTitleFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.YAxisTitleFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.YAxisTitleFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1186,7 +1186,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("XAxisLabelFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.XAxisLabelFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.XAxisLabelFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1203,7 +1203,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("YAxisLabelFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.YAxisLabelFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.YAxisLabelFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1220,7 +1220,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("LegendFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.LegendFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.LegendFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1237,7 +1237,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ToolbarActiveModeFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.ToolbarActiveModeFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.ToolbarActiveModeFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1254,7 +1254,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("ToolbarInactiveModeFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.ToolbarInactiveModeFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.ToolbarInactiveModeFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1303,7 +1303,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GridBackGroundColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.GridBackGroundColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.GridBackGroundColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -1808,7 +1808,7 @@ namespace AxiStripChartXControl
 			set
 			{
 				if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("PrinterCommentLinesFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
-				this.ocx.PrinterCommentLinesFontColor = ((uint)(GetOleColorFromColor(value)));
+				this.ocx.PrinterCommentLinesFontColor = GetOleColorFromColor(value);
 			}
 		}
 
@@ -2021,22 +2021,16 @@ namespace AxiStripChartXControl
 			this.ocx.SetChannelWarningLimitLowerLineStyle(index, value);
 		}
 
-		/// <summary>
-		/// The cast on the result restates the interop return type. The value is passed through
-		/// with no conversion.
-		/// </summary>
 		public virtual bool GetChannelControlLimitUpperShow(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitUpperShow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelControlLimitUpperShow(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitUpperShow(index);
 		}
 
 		public virtual double GetChannelControlLimitUpperValue(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitUpperValue", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelControlLimitUpperValue(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitUpperValue(index);
 		}
 
 		public virtual System.Drawing.Color GetChannelControlLimitUpperColor(int index)
@@ -2044,99 +2038,85 @@ namespace AxiStripChartXControl
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitUpperColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
 			// The control returns an OLE colour, which is converted to Color. The matching setter,
 			// SetChannelControlLimitUpperColor, still takes a raw uint.
-			uint retVal = (uint)this.ocx.GetChannelControlLimitUpperColor(index);
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetChannelControlLimitUpperColor(index));
 		}
 
 		public virtual iStripChartXControl.TxiChannelLineStyle GetChannelControlLimitUpperLineStyle(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitUpperLineStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			iStripChartXControl.TxiChannelLineStyle retVal = (iStripChartXControl.TxiChannelLineStyle)this.ocx.GetChannelControlLimitUpperLineStyle(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitUpperLineStyle(index);
 		}
 
 		public virtual bool GetChannelControlLimitLowerShow(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitLowerShow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelControlLimitLowerShow(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitLowerShow(index);
 		}
 
 		public virtual double GetChannelControlLimitLowerValue(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitLowerValue", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelControlLimitLowerValue(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitLowerValue(index);
 		}
 
 		public virtual System.Drawing.Color GetChannelControlLimitLowerColor(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitLowerColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			uint retVal = (uint)this.ocx.GetChannelControlLimitLowerColor(index);
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetChannelControlLimitLowerColor(index));
 		}
 
 		public virtual iStripChartXControl.TxiChannelLineStyle GetChannelControlLimitLowerLineStyle(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitLowerLineStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			iStripChartXControl.TxiChannelLineStyle retVal = (iStripChartXControl.TxiChannelLineStyle)this.ocx.GetChannelControlLimitLowerLineStyle(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitLowerLineStyle(index);
 		}
 
 		public virtual bool GetChannelWarningLimitUpperShow(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitUpperShow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelWarningLimitUpperShow(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitUpperShow(index);
 		}
 
 		public virtual double GetChannelWarningLimitUpperValue(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitUpperValue", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelWarningLimitUpperValue(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitUpperValue(index);
 		}
 
 		public virtual System.Drawing.Color GetChannelWarningLimitUpperColor(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitUpperColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			uint retVal = (uint)this.ocx.GetChannelWarningLimitUpperColor(index);
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetChannelWarningLimitUpperColor(index));
 		}
 
 		public virtual iStripChartXControl.TxiChannelLineStyle GetChannelWarningLimitUpperLineStyle(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitUpperLineStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			iStripChartXControl.TxiChannelLineStyle retVal = (iStripChartXControl.TxiChannelLineStyle)this.ocx.GetChannelWarningLimitUpperLineStyle(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitUpperLineStyle(index);
 		}
 
 		public virtual bool GetChannelWarningLimitLowerShow(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitLowerShow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelWarningLimitLowerShow(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitLowerShow(index);
 		}
 
 		public virtual double GetChannelWarningLimitLowerValue(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitLowerValue", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelWarningLimitLowerValue(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitLowerValue(index);
 		}
 
 		public virtual System.Drawing.Color GetChannelWarningLimitLowerColor(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitLowerColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			uint retVal = (uint)this.ocx.GetChannelWarningLimitLowerColor(index);
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetChannelWarningLimitLowerColor(index));
 		}
 
 		public virtual iStripChartXControl.TxiChannelLineStyle GetChannelWarningLimitLowerLineStyle(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitLowerLineStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			iStripChartXControl.TxiChannelLineStyle retVal = (iStripChartXControl.TxiChannelLineStyle)this.ocx.GetChannelWarningLimitLowerLineStyle(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitLowerLineStyle(index);
 		}
 
 		/// <summary>
@@ -2158,8 +2138,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetChannelVisibleInLegend(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelVisibleInLegend", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelVisibleInLegend(index);
-			return retVal;
+			return this.ocx.GetChannelVisibleInLegend(index);
 		}
 
 		public virtual void SetChannelVisibleInLegend(int index, bool value)
@@ -2242,8 +2221,7 @@ namespace AxiStripChartXControl
 		public virtual iStripChartXControl.TxiChannelDataSatus GetChannelDataStatus(int channel, int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelDataStatus", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			iStripChartXControl.TxiChannelDataSatus retVal = (iStripChartXControl.TxiChannelDataSatus)this.ocx.GetChannelDataStatus(channel, index);
-			return retVal;
+			return this.ocx.GetChannelDataStatus(channel, index);
 		}
 
 		/// <summary>
@@ -2290,29 +2268,25 @@ namespace AxiStripChartXControl
 		public virtual int GetChannelControlLimitLowerLineWidth(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitLowerLineWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetChannelControlLimitLowerLineWidth(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitLowerLineWidth(index);
 		}
 
 		public virtual int GetChannelControlLimitUpperLineWidth(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelControlLimitUpperLineWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetChannelControlLimitUpperLineWidth(index);
-			return retVal;
+			return this.ocx.GetChannelControlLimitUpperLineWidth(index);
 		}
 
 		public virtual int GetChannelWarningLimitLowerLineWidth(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitLowerLineWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetChannelWarningLimitLowerLineWidth(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitLowerLineWidth(index);
 		}
 
 		public virtual int GetChannelWarningLimitUpperLineWidth(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelWarningLimitUpperLineWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetChannelWarningLimitUpperLineWidth(index);
-			return retVal;
+			return this.ocx.GetChannelWarningLimitUpperLineWidth(index);
 		}
 
 		public virtual void SetGridLinesOnTop(bool value)
@@ -2351,8 +2325,7 @@ namespace AxiStripChartXControl
 		public virtual int GetObjectPointer()
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetObjectPointer", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetObjectPointer();
-			return retVal;
+			return this.ocx.GetObjectPointer();
 		}
 
 		/// <summary>
@@ -2362,8 +2335,7 @@ namespace AxiStripChartXControl
 		public virtual object GetBytesJPEG(int compression, bool progressive)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetBytesJPEG", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			object retVal = (object)this.ocx.GetBytesJPEG(compression, progressive);
-			return retVal;
+			return this.ocx.GetBytesJPEG(compression, progressive);
 		}
 
 		public virtual void PrintChart()
@@ -2375,8 +2347,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetChannelVisible(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelVisible", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelVisible(index);
-			return retVal;
+			return this.ocx.GetChannelVisible(index);
 		}
 
 		public virtual void SetChannelVisible(int index, bool value)
@@ -2410,22 +2381,19 @@ namespace AxiStripChartXControl
 		public virtual double GetChannelMin(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelMin", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelMin(index);
-			return retVal;
+			return this.ocx.GetChannelMin(index);
 		}
 
 		public virtual double GetChannelMax(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelMax", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelMax(index);
-			return retVal;
+			return this.ocx.GetChannelMax(index);
 		}
 
 		public virtual double GetChannelMean(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelMean", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelMean(index);
-			return retVal;
+			return this.ocx.GetChannelMean(index);
 		}
 
 		public virtual void RemoveAllChannels()
@@ -2447,8 +2415,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetChannelDataIsNull(int channel, int index, ref double data)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelDataIsNull", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetChannelDataIsNull(channel, index, ref data);
-			return retVal;
+			return this.ocx.GetChannelDataIsNull(channel, index, ref data);
 		}
 
 		public virtual void SaveToMetaFile(string fileName)
@@ -2464,15 +2431,13 @@ namespace AxiStripChartXControl
 		public virtual System.Drawing.Image GetSnapShotPicture()
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetSnapShotPicture", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			stdole.IPictureDisp retVal = (stdole.IPictureDisp)this.ocx.GetSnapShotPicture();
-			return (System.Drawing.Image)GetPictureFromIPicture(retVal);
+			return (System.Drawing.Image)GetPictureFromIPicture(this.ocx.GetSnapShotPicture());
 		}
 
 		public virtual int AddIndexTimeNow()
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddIndexTimeNow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.AddIndexTimeNow();
-			return retVal;
+			return this.ocx.AddIndexTimeNow();
 		}
 
 		public virtual void CopyToClipBoard()
@@ -2490,15 +2455,13 @@ namespace AxiStripChartXControl
 		public virtual int AddIndexTimeElapsedNow()
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddIndexTimeElapsedNow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.AddIndexTimeElapsedNow();
-			return retVal;
+			return this.ocx.AddIndexTimeElapsedNow();
 		}
 
 		public virtual System.Drawing.Color GetNextChannelColor()
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetNextChannelColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			uint retVal = (uint)this.ocx.GetNextChannelColor();
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetNextChannelColor());
 		}
 
 		public virtual void AddLabelChannel(double yPosition)
@@ -2522,8 +2485,7 @@ namespace AxiStripChartXControl
 		public virtual string GetLabelChannelText(int channel, int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelText", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			string retVal = (string)this.ocx.GetLabelChannelText(channel, index);
-			return retVal;
+			return this.ocx.GetLabelChannelText(channel, index);
 		}
 
 		public virtual void SetLabelChannelText(int channel, int index, string value)
@@ -2535,8 +2497,7 @@ namespace AxiStripChartXControl
 		public virtual double GetLabelChannelYPosition(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelYPosition", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetLabelChannelYPosition(index);
-			return retVal;
+			return this.ocx.GetLabelChannelYPosition(index);
 		}
 
 		public virtual void SetLabelChannelYPosition(int index, double value)
@@ -2548,8 +2509,7 @@ namespace AxiStripChartXControl
 		public virtual string GetLabelChannelFontName(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontName", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			string retVal = (string)this.ocx.GetLabelChannelFontName(index);
-			return retVal;
+			return this.ocx.GetLabelChannelFontName(index);
 		}
 
 		public virtual void SetLabelChannelFontName(int index, string value)
@@ -2561,8 +2521,7 @@ namespace AxiStripChartXControl
 		public virtual int GetLabelChannelFontSize(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontSize", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetLabelChannelFontSize(index);
-			return retVal;
+			return this.ocx.GetLabelChannelFontSize(index);
 		}
 
 		public virtual void SetLabelChannelFontSize(int index, int value)
@@ -2574,8 +2533,7 @@ namespace AxiStripChartXControl
 		public virtual System.Drawing.Color GetLabelChannelFontColor(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			uint retVal = (uint)this.ocx.GetLabelChannelFontColor(index);
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetLabelChannelFontColor(index));
 		}
 
 		/// <summary>
@@ -2590,8 +2548,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetLabelChannelFontBold(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontBold", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetLabelChannelFontBold(index);
-			return retVal;
+			return this.ocx.GetLabelChannelFontBold(index);
 		}
 
 		public virtual void SetLabelChannelFontBold(int index, bool value)
@@ -2603,8 +2560,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetLabelChannelFontItalic(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontItalic", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetLabelChannelFontItalic(index);
-			return retVal;
+			return this.ocx.GetLabelChannelFontItalic(index);
 		}
 
 		public virtual void SetLabelChannelFontItalic(int index, bool value)
@@ -2616,8 +2572,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetLabelChannelFontUnderLine(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontUnderLine", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetLabelChannelFontUnderLine(index);
-			return retVal;
+			return this.ocx.GetLabelChannelFontUnderLine(index);
 		}
 
 		public virtual void SetLabelChannelFontUnderLine(int index, bool value)
@@ -2629,8 +2584,7 @@ namespace AxiStripChartXControl
 		public virtual bool GetLabelChannelFontStrikeOut(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetLabelChannelFontStrikeOut", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			bool retVal = (bool)this.ocx.GetLabelChannelFontStrikeOut(index);
-			return retVal;
+			return this.ocx.GetLabelChannelFontStrikeOut(index);
 		}
 
 		public virtual void SetLabelChannelFontStrikeOut(int index, bool value)
@@ -2642,8 +2596,7 @@ namespace AxiStripChartXControl
 		public virtual double GetNow()
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetNow", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetNow();
-			return retVal;
+			return this.ocx.GetNow();
 		}
 
 		public virtual void SetChannelDataNull(int channel, int index)
@@ -2706,8 +2659,7 @@ namespace AxiStripChartXControl
 		public virtual string GetChannelTitle(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelTitle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			string retVal = (string)this.ocx.GetChannelTitle(index);
-			return retVal;
+			return this.ocx.GetChannelTitle(index);
 		}
 
 		public virtual void SetChannelTitle(int index, string value)
@@ -2725,15 +2677,13 @@ namespace AxiStripChartXControl
 		public virtual double GetChannelData(int channel, int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelData", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetChannelData(channel, index);
-			return retVal;
+			return this.ocx.GetChannelData(channel, index);
 		}
 
 		public virtual System.Drawing.Color GetChannelColor(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelColor", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			uint retVal = (uint)this.ocx.GetChannelColor(index);
-			return GetColorFromOleColor(retVal);
+			return GetColorFromOleColor(this.ocx.GetChannelColor(index));
 		}
 
 		/// <summary>
@@ -2749,8 +2699,7 @@ namespace AxiStripChartXControl
 		public virtual iStripChartXControl.TxiChannelLineStyle GetChannelLineStyle(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelLineStyle", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			iStripChartXControl.TxiChannelLineStyle retVal = (iStripChartXControl.TxiChannelLineStyle)this.ocx.GetChannelLineStyle(index);
-			return retVal;
+			return this.ocx.GetChannelLineStyle(index);
 		}
 
 		public virtual void SetChannelLineStyle(int index, iStripChartXControl.TxiChannelLineStyle value)
@@ -2762,8 +2711,7 @@ namespace AxiStripChartXControl
 		public virtual int GetChannelLineWidth(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetChannelLineWidth", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.GetChannelLineWidth(index);
-			return retVal;
+			return this.ocx.GetChannelLineWidth(index);
 		}
 
 		public virtual void SetChannelLineWidth(int index, int value)
@@ -2775,8 +2723,7 @@ namespace AxiStripChartXControl
 		public virtual double GetIndexTime(int index)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("GetIndexTime", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			double retVal = (double)this.ocx.GetIndexTime(index);
-			return retVal;
+			return this.ocx.GetIndexTime(index);
 		}
 
 		public virtual void ShowPropertyEditor()
@@ -2819,8 +2766,7 @@ namespace AxiStripChartXControl
 		public virtual int AddIndexTime(double time)
 		{
 			if (this.ocx == null) throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("AddIndexTime", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
-			int retVal = (int)this.ocx.AddIndexTime(time);
-			return retVal;
+			return this.ocx.AddIndexTime(time);
 		}
 
 		public virtual void ClearData()

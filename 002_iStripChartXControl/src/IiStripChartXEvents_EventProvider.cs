@@ -42,7 +42,7 @@ namespace iStripChartXControl {
             this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmpConnectionPoint);
             // A non-null m_ConnectionPoint is the flag every add method tests to decide whether
             // Init must run.
-            this.m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmpConnectionPoint));
+            this.m_ConnectionPoint = tmpConnectionPoint;
             // A fresh list is made on every Init. Init only runs while m_ConnectionPoint is null,
             // which holds before the first add and after the last remove has also cleared the
             // list, so no registered helper is dropped here.
