@@ -122,24 +122,24 @@ namespace iStripChartXControl
         /// Arguments are passed through unchanged in the interface's order: button, shift, then X
         /// and Y.
         /// </summary>
-        public void OnMouseDown(short a, short b, int c, int d) {
+        public void OnMouseDown(short Button, short Shift, int X, int Y) {
             if ((this.m_OnMouseDownDelegate != null)) {
-                this.m_OnMouseDownDelegate(a, b, c, d);
+                this.m_OnMouseDownDelegate(Button, Shift, X, Y);
             }
         }
         
         /// <summary>
         /// Here the first argument is Shift, not Button.
         /// </summary>
-        public void OnMouseMove(short a, int b, int c) {
+        public void OnMouseMove(short Shift, int X, int Y) {
             if ((this.m_OnMouseMoveDelegate != null)) {
-                this.m_OnMouseMoveDelegate(a, b, c);
+                this.m_OnMouseMoveDelegate(Shift, X, Y);
             }
         }
         
-        public void OnMouseUp(short a, short b, int c, int d) {
+        public void OnMouseUp(short Button, short Shift, int X, int Y) {
             if ((this.m_OnMouseUpDelegate != null)) {
-                this.m_OnMouseUpDelegate(a, b, c, d);
+                this.m_OnMouseUpDelegate(Button, Shift, X, Y);
             }
         }
         
@@ -177,21 +177,21 @@ namespace iStripChartXControl
         /// The ref parameter is forwarded to the delegate as ref, so a key change made by the
         /// handler is passed back through this call.
         /// </summary>
-        public void OnKeyPress(ref short a) {
+        public void OnKeyPress(ref short Key) {
             if ((this.m_OnKeyPressDelegate != null)) {
-                this.m_OnKeyPressDelegate(ref a);
+                this.m_OnKeyPressDelegate(ref Key);
             }
         }
         
-        public void OnKeyDown(ref short a, short b) {
+        public void OnKeyDown(ref short Key, short Shift) {
             if ((this.m_OnKeyDownDelegate != null)) {
-                this.m_OnKeyDownDelegate(ref a, b);
+                this.m_OnKeyDownDelegate(ref Key, Shift);
             }
         }
         
-        public void OnKeyUp(ref short a, short b) {
+        public void OnKeyUp(ref short Key, short Shift) {
             if ((this.m_OnKeyUpDelegate != null)) {
-                this.m_OnKeyUpDelegate(ref a, b);
+                this.m_OnKeyUpDelegate(ref Key, Shift);
             }
         }
         
