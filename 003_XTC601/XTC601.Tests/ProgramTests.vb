@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test a job of the program (shared/JOBS.md), run through its own forms on the thread where
+''' One test for each thing the program does, run through its own forms on the thread where
 ''' GLOBALS.Main runs (Ui), against the analyser stand-in on a link of the tests' own. Each test
 ''' connects as a user would and leaves through the program's ConnectMe, which stops polling and
 ''' logging and shows the connection console again.
